@@ -249,6 +249,8 @@ int FT_Write(int handle, const char *buffer, unsigned int size, unsigned int *wr
     unsigned int i;
     if (!valid(handle))
         return FT_INVALID_HANDLE;
+    if (!present())
+        return FT_IO_ERROR;
     for (i = 0; i < size; i++)
         receive(*p ? windows1252(utf8(&p)) : 0);
     *written = size;
