@@ -178,9 +178,9 @@ static unsigned int utf8(const unsigned char **p)
 
 int FT_Open(int deviceNumber, int *pHandle)
 {
-    if (deviceNumber != 0 || !present())
+    opened = deviceNumber == 0 && present();
+    if (!opened)
         return FT_DEVICE_NOT_FOUND;
-    opened = 1;
     queueLength = 0;
     expecting = COMMAND;
     *pHandle = HANDLE;

@@ -16,6 +16,9 @@ Friend Module Program
 
     ''' <summary>The main form that the program's start creates, shown, with no unit left connected.</summary>
     Friend Function StartMainForm() As Form1
+        For Each earlier As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            earlier.Dispose()
+        Next
         DalveLin.My.MyProject.Forms.Form1 = Nothing
         ftConnectStatus = 0
         avrConnectStatus = 0
