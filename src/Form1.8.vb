@@ -170,6 +170,28 @@ ShowStatus:
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TakeWrittenText(Me)
+    End Sub
+
+    ''' <summary>
+    ''' Mono's NumericUpDown, unlike .NET's, drops a Text written by code after one that did not
+    ''' change its text, so the Value stays behind what the box shows. Each box of this form takes
+    ''' a Text written by code (not typed into the focused box) as its Value, kept within Minimum
+    ''' and Maximum as .NET does.
+    ''' </summary>
+    Private Sub TakeWrittenText(ByVal parent As Control)
+        For Each child As Control In parent.Controls
+            If TypeOf child Is NumericUpDown Then AddHandler child.TextChanged, AddressOf NumericUpDown_TextChanged
+            TakeWrittenText(child)
+        Next
+    End Sub
+
+    Private Sub NumericUpDown_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim box As NumericUpDown = sender
+        Dim written As Decimal
+        If Not box.ContainsFocus AndAlso Decimal.TryParse(box.Text, written) Then
+            box.Value = Math.Min(box.Maximum, Math.Max(box.Minimum, written))
+        End If
     End Sub
 
     Private Sub ButtonCalibrateTpsClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalibrateTpsClose.Click

@@ -359,10 +359,11 @@ Partial Module pdcivj23_mod
         Result &= "22: " & s0 & " " & "<advance 1>" & vbNewLine
         s0 = ConvertStrToSignedDec(StringIn.Substring(1154, 2)) / 10
         Result &= "23: " & s0 & " " & "<advance 2>" & vbNewLine
-        ' The first two power jet bytes are signed and multiplied by 100 as numbers, so -12 prints
-        ' -1200 and 0 prints 0. The last two are signed and shown unscaled.
-        s0 = ConvertStrToSignedDec(StringIn.Substring(1156, 2)) * 100
-        s1 = ConvertStrToSignedDec(StringIn.Substring(1158, 2)) * 100
+        ' The first two power jet bytes are rpm / 100 like every other rpm byte, read unsigned and
+        ' multiplied by 100 as numbers, so 156 prints 15600 and 0 prints 0. The last two are signed
+        ' and shown unscaled.
+        s0 = ConvertStrToDec(StringIn.Substring(1156, 2)) * 100
+        s1 = ConvertStrToDec(StringIn.Substring(1158, 2)) * 100
         s2 = ConvertStrToSignedDec(StringIn.Substring(1160, 2))
         s3 = ConvertStrToSignedDec(StringIn.Substring(1162, 2))
         Result &= "24: " & s0 & " " & s1 & " " & s2 & " " & s3 & " " & "<power jet>" & vbNewLine

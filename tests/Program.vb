@@ -17,6 +17,7 @@ Friend Module Program
     ''' <summary>The main form that the program's start creates, shown, with no unit left connected.</summary>
     Friend Function StartMainForm() As Form1
         For Each earlier As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            If TypeOf earlier Is Form1 Then CType(earlier, Form1).Timer1.Enabled = False
             earlier.Dispose()
         Next
         DalveLin.My.MyProject.Forms.Form1 = Nothing
