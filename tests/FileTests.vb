@@ -9,9 +9,9 @@ Public Class FileTests
         Return Settings(form).ToDictionary(Function(c) c.Name, Function(c) If(TypeOf c Is CheckBox, CType(c, CheckBox).Checked.ToString(), CType(c, NumericUpDown).Value.ToString()))
     End Function
 
-    Private Shared Sub ChangeAll(ByVal form As Form1, ByVal share As Decimal)
+    Private Shared Sub ChangeAll(ByVal form As Form1)
         For Each n As NumericUpDown In Settings(form).OfType(Of NumericUpDown)()
-            n.Value = Math.Round((n.Minimum + (n.Maximum - n.Minimum) * share) / n.Increment) * n.Increment
+            n.Value = Math.Round((n.Minimum + (n.Maximum - n.Minimum) * 0.75D) / n.Increment) * n.Increment
         Next
         For Each box As CheckBox In {form.TpsEnable, form.PowerJetEnable, form.IgnMapSw, form.PvMapSw, form.DynamicTps}
             box.Checked = Not box.Checked
@@ -21,7 +21,7 @@ Public Class FileTests
     <Fact>
     Public Sub SavedRecordOpensBackIntoEveryControl()
         Dim form As Form1 = StartMainForm()
-        ChangeAll(form, 0.75D)
+        ChangeAll(form)
         Dim saved As Dictionary(Of String, String) = Shown(form)
         CollectData_pdcivj23()
         Dim record As String = avrDataString
