@@ -174,10 +174,13 @@ ShowStatus:
     End Sub
 
     ''' <summary>
-    ''' Mono's NumericUpDown, unlike .NET's, drops a Text written by code after one that did not
-    ''' change its text, so the Value stays behind what the box shows. Each box of this form takes
-    ''' a Text written by code (not typed into the focused box) as its Value, kept within Minimum
-    ''' and Maximum as .NET does.
+    ''' Mono's NumericUpDown, unlike .NET's, takes the first text change after a Text that did not
+    ''' change its text for its own formatting, so a Text written by code, or a user's one-keystroke
+    ''' edit, never reaches the Value, which stays behind what the box shows. Each box of this form
+    ''' takes a Text written by code (not typed into the focused box) as its Value, kept within
+    ''' Minimum and Maximum as .NET does, and marks a change of the focused box's text as the
+    ''' user's edit, which the box parses into its Value on Enter, when it loses focus or when its
+    ''' Value is read.
     ''' </summary>
     Private Sub TakeWrittenText(ByVal parent As Control)
         For Each child As Control In parent.Controls
@@ -189,7 +192,9 @@ ShowStatus:
     Private Sub NumericUpDown_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim box As NumericUpDown = sender
         Dim written As Decimal
-        If Not box.ContainsFocus AndAlso Decimal.TryParse(box.Text, written) Then
+        If box.ContainsFocus Then
+            GetType(UpDownBase).GetProperty("UserEdit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(box, True)
+        ElseIf Decimal.TryParse(box.Text, written) Then
             box.Value = Math.Min(box.Maximum, Math.Max(box.Minimum, written))
         End If
     End Sub

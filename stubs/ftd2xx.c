@@ -8,6 +8,9 @@
  *                  four software version bytes, two data version bytes)
  *   bytes 9-264    data memory ("m" reads, "M" writes)
  *   bytes 265-1288 EEPROM ("d" reads, "D" writes)
+ *   byte 1289      the last command written at data address 0 (the PV open test: 0x64 on, 0 off)
+ * Data addresses 0 and 1 are command registers when written, live values (the rpm) when read:
+ * "M" at address 0 goes to byte 1289, and "M" at address 1 clears the PV error (address 14).
  * Every access goes to the file at once. No variable or no file: no cable is found. The file
  * removed while open: the cable is pulled.
  */
@@ -25,6 +28,10 @@
 #define DATA_SIZE 256
 #define EEP_BASE (DATA_BASE + DATA_SIZE)
 #define EEP_SIZE 1024
+#define COMMAND_BYTE (EEP_BASE + EEP_SIZE)
+#define PV_OPEN_COMMAND 0
+#define PV_ERROR_RESET 1
+#define PV_ERROR 14
 
 #define HANDLE 1
 
@@ -102,7 +109,11 @@ static void receive(unsigned char b)
         expecting = COMMAND;
         return;
     case DATA_BYTE:
-        if (address < DATA_SIZE)
+        if (address == PV_OPEN_COMMAND)
+            store(COMMAND_BYTE, b);
+        else if (address == PV_ERROR_RESET)
+            store(DATA_BASE + PV_ERROR, 0);
+        else if (address < DATA_SIZE)
             store(DATA_BASE + address, b);
         address++;
         expecting = COMMAND;

@@ -50,4 +50,20 @@ Public Class FileTests
         GetDataPosition(record.Replace("1c:", "xx:"), "1c:", 0)
         Assert.Equal(1, dataError)
     End Sub
+
+    <Fact>
+    Public Sub AOneKeystrokeEditAfterOpenIsTakenOnLeavingTheBox()
+        Dim form As Form1 = StartMainForm()
+        form.IgnMap1Points.Value = 14
+        CollectData_pdcivj23()
+        form.IgnMap1Points.Value = 10
+        ShowDataString_pdcivj23()
+        Assert.True(form.Ign1Tps3Rpm6.Enabled)
+
+        form.IgnMap1Points.Focus()
+        form.IgnMap1Points.Controls.OfType(Of TextBox).Single().Text = "5"
+        form.ButtonPlusIgn1.Focus()
+        Assert.Equal(5D, form.IgnMap1Points.Value)
+        Assert.False(form.Ign1Tps3Rpm6.Enabled)
+    End Sub
 End Class

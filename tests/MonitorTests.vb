@@ -24,6 +24,8 @@ Public Class MonitorTests
         form.DutySolenoidEnable.Checked = True
         Tick(monitor.Timer1)
         Assert.Equal("55%", monitor.LabelDutyJet2.Text)
+        Assert.Equal("5250", monitor.LabelRpm.Text)
+        Assert.Equal("", monitor.LabelPvErr.Text)
 
         monitor.Button_Exit.PerformClick()
         Assert.True(monitor.IsDisposed)

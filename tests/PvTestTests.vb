@@ -51,13 +51,13 @@ Public Class PvTestTests
         form.ButtonTestPvOpen.PerformClick()
         Dim dialog As FormPvOpen = DalveLin.My.MyProject.Forms.FormPvOpen
         Assert.Equal(640, Eeprom16(595))
-        Assert.Equal(&H64, BoardBytes(9, 1)(0))
+        Assert.Equal(&H64, BoardBytes(1289, 1)(0))
 
         dialog.OpenPosition.Value = 650
         dialog.ButtonOk.PerformClick()
         Assert.Equal(650D, form.PvOpenPosition.Value)
         Assert.Equal(650, Eeprom16(595))
-        Assert.Equal(0, BoardBytes(9, 1)(0))
+        Assert.Equal(0, BoardBytes(1289, 1)(0))
         Assert.True(form.Enabled)
     End Sub
 
