@@ -115,10 +115,10 @@ Public Class FormMonitor
             If retString = 1 Then LabelPvErr.Text = "PV Error 1"
             If retString = 2 Then LabelPvErr.Text = "PV Error 2"
 
-            ' Exit clicked while Timer1 was off did not close the form, so this path goes through
-            ' ComFail and the close below.
+            ' Exit clicked while Timer1 was off did not close the form, so this path leaves the
+            ' loop for the close below.
             If ExitButton = 1 Then
-                GoTo ComFail
+                Exit Do
             End If
             Timer1.Enabled = True ' start principal timer
             Exit Sub ' return to timer
