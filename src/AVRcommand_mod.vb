@@ -51,7 +51,7 @@ Module AVRcommand_mod
         ftHandle = handleTemp
 
         ' The board must use the same framing: 9600 baud, 8 data bits, even parity, 1 stop bit.
-        ftStatus = FT_SetBaudRate(ftHandle, 9600)
+        ftStatus = FT_SetBaudRate(ftHandle, FT_BAUD.FT_BAUD_9600)
         If (ftStatus <> D2XX_mod.FT_STATUS.FT_OK) Then
             comErr = 1
             Exit Sub

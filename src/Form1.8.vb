@@ -54,9 +54,9 @@ Partial Public Class Form1
             If avrConnectStatus = 1 Then
                 GoTo ShowStatus
             End If
-            ' Flag 3 is the D2XX receive (1) plus transmit (2) purge, so stale bytes in either
-            ' buffer cannot be taken for the identification reply that follows.
-            ftStatus = D2XX_mod.FT_Purge(ftHandle, 3)
+            ' Both buffers are purged, so stale bytes in either cannot be taken for the
+            ' identification reply that follows.
+            ftStatus = D2XX_mod.FT_Purge(ftHandle, FT_PURGE_.FT_PURGE_RX Or FT_PURGE_.FT_PURGE_TX)
             If ftStatus <> D2XX_mod.FT_STATUS.FT_OK Then
                 comErr = 1
                 ' Leaving here skips ShowStatus, so the display keeps the previous tick's state.

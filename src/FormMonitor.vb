@@ -137,8 +137,7 @@ ComFail:
         ExitButton = 1
         ' While a pass runs, Timer1 is off and the tick handler does the close instead.
         If Timer1.Enabled = True Then
-            ' In the FTDI D2XX API, mask 1 purges the receive buffer.
-            FT_Purge(ftHandle, 1)
+            FT_Purge(ftHandle, FT_PURGE_.FT_PURGE_RX)
             Timer1.Enabled = False
             Form1.Enabled = True
             Form1.Timer1.Enabled = True
