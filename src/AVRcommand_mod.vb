@@ -108,7 +108,7 @@ Module AVRcommand_mod
             Exit Sub
         End If
 
-        outBuf = CChar("Q")
+        outBuf = "Q"
         ftStatus = FT_Write(ftHandle, outBuf, 1, bW)
         If (ftStatus <> D2XX_mod.FT_STATUS.FT_OK) Then
             comErr = 1
@@ -151,7 +151,7 @@ Module AVRcommand_mod
             Exit Sub
         End If
 
-        outBuf = CChar("A")
+        outBuf = "A"
         ftStatus = FT_Write(ftHandle, outBuf, 1, bW)
         If (ftStatus <> D2XX_mod.FT_STATUS.FT_OK) Then
             comErr = 1
@@ -195,7 +195,7 @@ Module AVRcommand_mod
             Exit Sub
         End If
 
-        outBuf = CChar("i")
+        outBuf = "i"
         ftStatus = FT_Write(ftHandle, outBuf, 1, bW)
         If (ftStatus <> D2XX_mod.FT_STATUS.FT_OK) Then
             comErr = 1
@@ -266,7 +266,7 @@ Module AVRcommand_mod
             Exit Sub
         End If
 
-        outBuf = CChar("a")
+        outBuf = "a"
         ftStatus = FT_Write(ftHandle, outBuf, 1, bW)
         If (ftStatus <> D2XX_mod.FT_STATUS.FT_OK) Then
             comErr = 1
@@ -290,14 +290,14 @@ Module AVRcommand_mod
             Exit Sub
         End If
 
-        outBuf = CChar(Chr(address And &HFF))
+        outBuf = Chr(address And &HFF)
         ftStatus = FT_Write(ftHandle, outBuf, 1, bW)
         If (ftStatus <> D2XX_mod.FT_STATUS.FT_OK) Then
             comErr = 1
             Exit Sub
         End If
 
-        outBuf = CChar(Chr(address >> 8))
+        outBuf = Chr(address >> 8)
         ftStatus = FT_Write(ftHandle, outBuf, 1, bW)
         If (ftStatus <> D2XX_mod.FT_STATUS.FT_OK) Then
             comErr = 1
@@ -321,7 +321,7 @@ Module AVRcommand_mod
             Exit Function
         End If
 
-        outBuf = CChar("d")
+        outBuf = "d"
         ftStatus = FT_Write(ftHandle, outBuf, 1, bW)
         If (ftStatus <> D2XX_mod.FT_STATUS.FT_OK) Then
             comErr = 1
@@ -376,7 +376,7 @@ Module AVRcommand_mod
             Exit Sub
         End If
 
-        outBuf = CChar("D")
+        outBuf = "D"
         ftStatus = FT_Write(ftHandle, outBuf, 1, bW)
         If (ftStatus <> D2XX_mod.FT_STATUS.FT_OK) Then
             comErr = 1
@@ -400,7 +400,7 @@ Module AVRcommand_mod
             Exit Sub
         End If
 
-        outBuf = CChar(Chr(data))
+        outBuf = Chr(data)
         ftStatus = FT_Write(ftHandle, outBuf, 1, bW)
         If (ftStatus <> D2XX_mod.FT_STATUS.FT_OK) Then
             comErr = 1
@@ -427,7 +427,7 @@ Module AVRcommand_mod
             Exit Function
         End If
 
-        outBuf = CChar("m")
+        outBuf = "m"
         ftStatus = FT_Write(ftHandle, outBuf, 1, bW)
         If (ftStatus <> D2XX_mod.FT_STATUS.FT_OK) Then
             comErr = 1
@@ -482,7 +482,7 @@ Module AVRcommand_mod
             Exit Sub
         End If
 
-        outBuf = CChar("M")
+        outBuf = "M"
         ftStatus = FT_Write(ftHandle, outBuf, 1, bW)
         If (ftStatus <> D2XX_mod.FT_STATUS.FT_OK) Then
             comErr = 1
@@ -506,7 +506,7 @@ Module AVRcommand_mod
             Exit Sub
         End If
 
-        outBuf = CChar(Chr(data))
+        outBuf = Chr(data)
         ftStatus = FT_Write(ftHandle, outBuf, 1, bW)
         If (ftStatus <> D2XX_mod.FT_STATUS.FT_OK) Then
             comErr = 1
