@@ -40,7 +40,7 @@ Module Func_mod
     End Function
 
     Function ConvertStrToDec(ByVal Str As String) As Byte
-        Dim hexH, hexL As Byte
+        Dim hexH As Byte
         ' Val returns 0 for a letter, so the letter checks below set the value instead. Only the
         ' first two characters are read.
         hexH = Val(Str.Substring(0, 1)) * 16
